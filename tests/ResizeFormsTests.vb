@@ -33,14 +33,12 @@ Public Class ResizeFormsTests
             Assert.Equal(fontSize * f(2), button.Font.Size, 3)
             ' A ComboBox keeps its height.
             Assert.Equal(New Rectangle(CInt(10 * f(0)), CInt(10 * f(1)), CInt(120 * f(0)), 80), combo.Bounds)
-            Dim size As New Size(600, 400)
-            If resizeForm Then size = New Size(CInt(600 * (screenSize.Width + 12) / 1024), CInt(400 * (screenSize.Height + 12) / 768))
-            Assert.Equal(size, form.Size)
+            Dim bounds As New Rectangle(5, 7, 600, 400)
             If resizeForm And f(0) <> 1 Then
-                Assert.Equal(New Point(CInt((screenSize.Width + 12 - size.Width) / 2), CInt((screenSize.Height + 12 - size.Height) / 2)), form.Location)
-            Else
-                Assert.Equal(New Point(5, 7), form.Location)
+                Dim size As New Size(CInt(600 * (screenSize.Width + 12) / 1024), CInt(400 * (screenSize.Height + 12) / 768))
+                bounds = New Rectangle(CInt((screenSize.Width + 12 - size.Width) / 2), CInt((screenSize.Height + 12 - size.Height) / 2), size.Width, size.Height)
             End If
+            Assert.Equal(bounds, form.Bounds)
         End Using
     End Sub
 
