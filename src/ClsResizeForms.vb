@@ -247,10 +247,11 @@ Public Class ClsResizeForms
     End Sub
 
     ''' <summary>
-    ''' Only the first table style's columns are scaled. A grid with no table style throws here, the
-    ''' caller's Catch then ends the whole pass, and later controls stay unscaled.
+    ''' Only the first table style's columns are scaled. A grid with no table style has no column
+    ''' styles to scale, so its columns are left alone and the pass goes on.
     ''' </summary>
     Private Shared Sub ResizeColumnsDG(ByRef ct As Control, ByVal RatioW As Single)
+        If CType(ct, System.Windows.Forms.DataGrid).TableStyles.Count = 0 Then Exit Sub
         For Each d As System.Windows.Forms.DataGridColumnStyle In CType(ct, System.Windows.Forms.DataGrid).TableStyles.Item(0).GridColumnStyles
             d.Width = d.Width * RatioW
         Next

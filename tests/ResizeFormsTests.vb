@@ -64,10 +64,12 @@ Public Class ResizeFormsTests
             Dim button As New Button With {.Bounds = New Rectangle(10, 20, 60, 30)}
             Dim list As New ListBox With {.Bounds = New Rectangle(10, 120, 100, 100)}
             Dim grid As New DataGridView With {.Bounds = New Rectangle(150, 120, 200, 100)}
+            ' A classic DataGrid with no table style, first in the panel, must not stop the pass.
+            Dim oldGrid As New DataGrid With {.Bounds = New Rectangle(260, 10, 100, 100)}
             grid.Columns.Add("A", "A")
             grid.Columns(0).Width = 100
             group.Controls.Add(button)
-            panel.Controls.AddRange(New Control() {combo, group, list, grid})
+            panel.Controls.AddRange(New Control() {oldGrid, combo, group, list, grid})
             form.Controls.Add(panel)
             Dim fontSize As Single = button.Font.Size
             Dim listBounds As Rectangle = list.Bounds
@@ -76,6 +78,7 @@ Public Class ResizeFormsTests
 
             Assert.Equal(New Rectangle(15, 20, 600, 600), panel.Bounds)
             Assert.Equal(New Rectangle(15, 20, 180, 80), combo.Bounds)
+            Assert.Equal(New Rectangle(390, 20, 150, 200), oldGrid.Bounds)
             Assert.Equal(New Rectangle(15, 40, 90, 60), button.Bounds)
             Assert.False(list.IntegralHeight)
             Assert.Equal(Scaled(listBounds, 1.5, 2), list.Bounds)
