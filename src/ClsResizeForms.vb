@@ -139,7 +139,6 @@ Public Class ClsResizeForms
                 ElseIf TypeOf ct.Controls(l_sin_i) Is ListBox Then
                     Dim list As New ListBox
                     list = ct.Controls(l_sin_i)
-                    Dim flagAux As Boolean = list.IntegralHeight
                     ' This is turned off so the list keeps the scaled height instead of snapping
                     ' to whole rows.
                     list.IntegralHeight = False
@@ -178,10 +177,7 @@ Public Class ClsResizeForms
         'IMPORTANTE: I adaptadores se usan para cambiar el tamaño de todos los controles.
 
         Try
-            Dim l_sin_FactorP As Single
             Dim l_sin_i As Integer
-
-            l_sin_FactorP = (l_sin_OrigFactorX + l_sin_OrigFactorY) / 2
 
             With def_MyForm
                 'si hay un encapsulamiento, entonces estos elementos se modifican, para que siempre tengan la misma ubicacion que el resto
@@ -217,7 +213,6 @@ Public Class ClsResizeForms
                     ElseIf TypeOf .Controls(l_sin_i) Is ListBox Then
                         Dim list As New ListBox
                         list = .Controls(l_sin_i)
-                        Dim flagAux As Boolean = list.IntegralHeight
                         list.IntegralHeight = False
                         list.Left = list.Left * l_sin_OrigFactorX
                         list.Top = list.Top * l_sin_OrigFactorY
@@ -267,7 +262,6 @@ Public Class ClsResizeForms
         'IMPORTANTE: I adaptadores se usan para cambiar el tamaño de todos los controles. 
 
         Try
-            Dim l_sin_FactorP As Single
             Dim l_sin_i As Integer
 
             ' These factors are ratios of the new size to the current one, since controls are
@@ -275,7 +269,6 @@ Public Class ClsResizeForms
             ' Resize_Encapsulations call uses.
             l_sin_OrigFactorX = l_sin_FactorX
             l_sin_OrigFactorY = l_sin_FactorY
-            l_sin_FactorP = (l_sin_OrigFactorX + l_sin_OrigFactorY) / 2
 
             ' Here the reduction is 0.999 rather than 0.98. For example, factors of 1.1 and 1.0
             ' give 1.05 × 0.999 = 1.04895.
@@ -316,7 +309,6 @@ Public Class ClsResizeForms
                     ElseIf TypeOf .Controls(l_sin_i) Is ListBox Then
                         Dim list As New ListBox
                         list = .Controls(l_sin_i)
-                        Dim flagAux As Boolean = list.IntegralHeight
                         list.IntegralHeight = False
                         list.Left = list.Left * l_sin_OrigFactorX
                         list.Top = list.Top * l_sin_OrigFactorY
