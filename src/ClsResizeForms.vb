@@ -137,8 +137,7 @@ Public Class ClsResizeForms
                     ct.Controls(l_sin_i).Height = ct.Controls(l_sin_i).Height * l_sin_OrigFactorY
                     ResizeColumnsDGV(ct.Controls(l_sin_i), l_sin_OrigFactorX)
                 ElseIf TypeOf ct.Controls(l_sin_i) Is ListBox Then
-                    Dim list As New ListBox
-                    list = ct.Controls(l_sin_i)
+                    Dim list As ListBox = ct.Controls(l_sin_i)
                     ' This is turned off so the list keeps the scaled height instead of snapping
                     ' to whole rows.
                     list.IntegralHeight = False
@@ -211,8 +210,7 @@ Public Class ClsResizeForms
                         .Controls(l_sin_i).Height = .Controls(l_sin_i).Height * l_sin_OrigFactorY
                         ResizeColumnsDGV(.Controls(l_sin_i), l_sin_OrigFactorX)
                     ElseIf TypeOf .Controls(l_sin_i) Is ListBox Then
-                        Dim list As New ListBox
-                        list = .Controls(l_sin_i)
+                        Dim list As ListBox = .Controls(l_sin_i)
                         list.IntegralHeight = False
                         list.Left = list.Left * l_sin_OrigFactorX
                         list.Top = list.Top * l_sin_OrigFactorY
@@ -307,8 +305,7 @@ Public Class ClsResizeForms
                         .Controls(l_sin_i).Height = .Controls(l_sin_i).Height * l_sin_OrigFactorY
                         ResizeColumnsDGV(.Controls(l_sin_i), l_sin_OrigFactorX)
                     ElseIf TypeOf .Controls(l_sin_i) Is ListBox Then
-                        Dim list As New ListBox
-                        list = .Controls(l_sin_i)
+                        Dim list As ListBox = .Controls(l_sin_i)
                         list.IntegralHeight = False
                         list.Left = list.Left * l_sin_OrigFactorX
                         list.Top = list.Top * l_sin_OrigFactorY
