@@ -170,8 +170,7 @@ Public Class MainForm
     End Sub
     Private Sub TxtFlowRate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtFlowRate.KeyPress
         keyFlag = 0
-        ' 13 is Enter.
-        If Asc(e.KeyChar) = 13 Then
+        If e.KeyChar = ControlChars.Cr Then
             If TxtFlowRate.Text = "" Then Exit Sub
             CalculateDuctSize()
         End If
@@ -188,7 +187,7 @@ Public Class MainForm
     End Sub
     Private Sub TxtVelocity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtVelocity.KeyPress
         keyFlag = 1
-        If Asc(e.KeyChar) = 13 Then
+        If e.KeyChar = ControlChars.Cr Then
             If TxtVelocity.Text = "" Then Exit Sub
             CalculateDuctSize()
         End If
@@ -204,7 +203,7 @@ Public Class MainForm
     End Sub
     Private Sub TxtFriction_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtFriction.KeyPress
         keyFlag = 2
-        If Asc(e.KeyChar) = 13 Then
+        If e.KeyChar = ControlChars.Cr Then
             If TxtFriction.Text = "" Then Exit Sub
             CalculateDuctSize()
         End If
@@ -220,7 +219,7 @@ Public Class MainForm
     End Sub
     Private Sub TxtDia_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtDia.KeyPress
         keyFlag = 3
-        If Asc(e.KeyChar) = 13 Then
+        If e.KeyChar = ControlChars.Cr Then
             If TxtDia.Text = "" Then Exit Sub
             CalculateDuctSize()
         End If
@@ -229,7 +228,7 @@ Public Class MainForm
     End Sub
 
     Private Sub TxtDuctLen_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtDuctLen.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If e.KeyChar = ControlChars.Cr Then
             ductlength = Val(TxtDuctLen.Text)
             ' Recomputes only the pressure drop from the current flow and diameter. The table is
             ' not rebuilt.
